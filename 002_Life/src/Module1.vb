@@ -1,4 +1,4 @@
-Module Module1
+Public Module Module1
     Public Function StrLeft(ByVal InString As String, ByVal LeftLen As Integer) As String
         '取InString的左邊字串，取幾個字
         If Trim(InString) = "" Then
